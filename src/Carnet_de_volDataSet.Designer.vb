@@ -459,6 +459,7 @@ Partial Public Class Carnet_de_volDataSet
         Public Sub New()
             MyBase.New
             Me.TableName = "Pagecdv"
+            Me.Namespace = "http://tempuri.org/Carnet_de_volDataSet.xsd"
             Me.BeginInit
             Me.InitClass
             Me.EndInit
@@ -1014,6 +1015,394 @@ Partial Public Class Carnet_de_volDataSet
         End Property
         
         Public Event PagecdvRowChanging As PagecdvRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+            Dim ds As Carnet_de_volDataSet = New Carnet_de_volDataSet()
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "PagecdvDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Partial Public Class avionDataTable
+        Inherits Global.System.Data.TypedTableBase(Of avionRow)
+        
+        Private columnMATRICUL As Global.System.Data.DataColumn
+        
+        Private columnT_YPE As Global.System.Data.DataColumn
+        
+        Private columnCLAIR As Global.System.Data.DataColumn
+        
+        Private columnCLASSE As Global.System.Data.DataColumn
+        
+        Private columnHEURE_DC As Global.System.Data.DataColumn
+        
+        Private columnHEURE_SOLO As Global.System.Data.DataColumn
+        
+        Private columnCLUB As Global.System.Data.DataColumn
+        
+        Private columnSIMULATEUR As Global.System.Data.DataColumn
+        
+        Private columnVISIBLE As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "avion"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property MATRICULColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMATRICUL
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property T_YPEColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnT_YPE
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CLAIRColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCLAIR
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CLASSEColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCLASSE
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property HEURE_DCColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHEURE_DC
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property HEURE_SOLOColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHEURE_SOLO
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CLUBColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCLUB
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property SIMULATEURColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSIMULATEUR
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property VISIBLEColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnVISIBLE
+            End Get
+        End Property
+        
+        Public Event avionRowChanging As avionRowChangeEventHandler
+        
+        Public Event avionRowChanged As avionRowChangeEventHandler
+        
+        Public Event avionRowDeleting As avionRowChangeEventHandler
+        
+        Public Event avionRowDeleted As avionRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub InitVars()
+            Me.columnMATRICUL = MyBase.Columns("MATRICUL")
+            Me.columnT_YPE = MyBase.Columns("T_YPE")
+            Me.columnCLAIR = MyBase.Columns("CLAIR")
+            Me.columnCLASSE = MyBase.Columns("CLASSE")
+            Me.columnHEURE_DC = MyBase.Columns("HEURE_DC")
+            Me.columnHEURE_SOLO = MyBase.Columns("HEURE_SOLO")
+            Me.columnCLUB = MyBase.Columns("CLUB")
+            Me.columnSIMULATEUR = MyBase.Columns("SIMULATEUR")
+            Me.columnVISIBLE = MyBase.Columns("VISIBLE")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+            Me.columnMATRICUL = New Global.System.Data.DataColumn("MATRICUL", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMATRICUL)
+            Me.columnT_YPE = New Global.System.Data.DataColumn("T_YPE", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnT_YPE)
+            Me.columnCLAIR = New Global.System.Data.DataColumn("CLAIR", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCLAIR)
+            Me.columnCLASSE = New Global.System.Data.DataColumn("CLASSE", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCLASSE)
+            Me.columnHEURE_DC = New Global.System.Data.DataColumn("HEURE_DC", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnHEURE_DC)
+            Me.columnHEURE_SOLO = New Global.System.Data.DataColumn("HEURE_SOLO", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnHEURE_SOLO)
+            Me.columnCLUB = New Global.System.Data.DataColumn("CLUB", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCLUB)
+            Me.columnSIMULATEUR = New Global.System.Data.DataColumn("SIMULATEUR", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSIMULATEUR)
+            Me.columnVISIBLE = New Global.System.Data.DataColumn("VISIBLE", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnVISIBLE)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New avionRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(avionRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            If (Not (Me.avionRowChangedEvent) Is Nothing) Then
+                RaiseEvent avionRowChanged(Me, New avionRowChangeEvent(CType(e.Row,avionRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            If (Not (Me.avionRowChangingEvent) Is Nothing) Then
+                RaiseEvent avionRowChanging(Me, New avionRowChangeEvent(CType(e.Row,avionRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            If (Not (Me.avionRowDeletedEvent) Is Nothing) Then
+                RaiseEvent avionRowDeleted(Me, New avionRowChangeEvent(CType(e.Row,avionRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            If (Not (Me.avionRowDeletingEvent) Is Nothing) Then
+                RaiseEvent avionRowDeleting(Me, New avionRowChangeEvent(CType(e.Row,avionRow), e.Action))
+            End If
+        End Sub
+        
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema"),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Partial Public Class LivreDataTable
+        Inherits Global.System.Data.TypedTableBase(Of LivreRow)
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "Livre"
+            Me.Namespace = "http://tempuri.org/Carnet_de_volDataSet.xsd"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property P_AGEColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnP_AGE
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property LIGNEColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLIGNE
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property D_ATEColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnD_ATE
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property NATUREColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNATURE
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property DEBITColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDEBIT
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CREDITColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCREDIT
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property SOLDEColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSOLDE
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property REFColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnREF
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property REGULColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnREGUL
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property NMRCARNETColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNMRCARNET
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub InitVars()
+            Me.columnP_AGE = MyBase.Columns("P_AGE")
+            Me.columnLIGNE = MyBase.Columns("LIGNE")
+            Me.columnD_ATE = MyBase.Columns("D_ATE")
+            Me.columnNATURE = MyBase.Columns("NATURE")
+            Me.columnDEBIT = MyBase.Columns("DEBIT")
+            Me.columnCREDIT = MyBase.Columns("CREDIT")
+            Me.columnSOLDE = MyBase.Columns("SOLDE")
+            Me.columnREF = MyBase.Columns("REF")
+            Me.columnREGUL = MyBase.Columns("REGUL")
+            Me.columnNMRCARNET = MyBase.Columns("NMRCARNET")
+        End Sub
         
     End Class
     
