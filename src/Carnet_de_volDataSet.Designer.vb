@@ -1206,6 +1206,13 @@ Partial Public Class Carnet_de_volDataSet
         Public Event avionRowDeleted As avionRowChangeEventHandler
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As avionDataTable = CType(MyBase.Clone,avionDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Friend Sub InitVars()
             Me.columnMATRICUL = MyBase.Columns("MATRICUL")
             Me.columnT_YPE = MyBase.Columns("T_YPE")
@@ -1389,6 +1396,13 @@ Partial Public Class Carnet_de_volDataSet
                 Return Me.columnNMRCARNET
             End Get
         End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As LivreDataTable = CType(MyBase.Clone,LivreDataTable)
+            cln.InitVars
+            Return cln
+        End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Friend Sub InitVars()

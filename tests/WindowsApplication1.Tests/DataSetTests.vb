@@ -79,6 +79,8 @@ Public Class DataSetTests
     Public Sub CloneAndCopyGiveWorkingTypedTables()
         Dim ds As Carnet_de_volDataSet = Filled()
         AssertFilled(CType(ds.Copy(), Carnet_de_volDataSet))
+        Assert.Equal("F-GABC", CType(ds.avion.Copy().Rows(0), Carnet_de_volDataSet.avionRow).MATRICUL)
+        Assert.Equal("Cotisation", CType(ds.Livre.Copy().Rows(0), Carnet_de_volDataSet.LivreRow).NATURE)
         Dim clone As Carnet_de_volDataSet = CType(ds.Clone(), Carnet_de_volDataSet)
         Assert.Empty(clone.avion)
         Dim plane As Carnet_de_volDataSet.avionRow = CType(clone.avion.NewRow(), Carnet_de_volDataSet.avionRow)
