@@ -1112,6 +1112,7 @@ Partial Public Class Carnet_de_volDataSet
         Public Sub New()
             MyBase.New
             Me.TableName = "avion"
+            Me.Namespace = "http://tempuri.org/Carnet_de_volDataSet.xsd"
             Me.BeginInit
             Me.InitClass
             Me.EndInit
